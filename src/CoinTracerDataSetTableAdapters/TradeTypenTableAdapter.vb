@@ -1,0 +1,25 @@
+Option Explicit On
+
+Namespace CoinTracerDataSetTableAdapters
+    
+    Partial Public Class TradeTypenTableAdapter
+
+        Public Overloads Function FillBySQL(dataTable As CoinTracerDataSet.TradeTypenDataTable,
+                                             Optional WhereEtcExpression As String = "") As Integer
+            ' Rebuilding resets the text to the default query; otherwise an earlier expression
+            ' stays in it.
+            If _commandCollection Is Nothing Or ClearBeforeFill Then InitCommandCollection()
+            Dim sql As String = _commandCollection(0).CommandText
+            If WhereEtcExpression.ToUpper.StartsWith("SELECT") Then                 'damit kann ein ganzer neuer SQL-Command übergeben werden; äußerst praktisch!
+                _commandCollection(0).CommandText = WhereEtcExpression
+            ElseIf sql.ToUpper.Contains("ORDER BY") Then
+                ' Inserts the expression before ORDER BY, keeping the default sort by SortID,
+                ' Bezeichnung.
+                _commandCollection(0).CommandText = sql.Replace("ORDER BY", WhereEtcExpression & " ORDER BY")
+            Else
+                _commandCollection(0).CommandText += " " & WhereEtcExpression
+            End If
+            Return Fill(dataTable)
+        End Function
+    End Class
+End Namespace
