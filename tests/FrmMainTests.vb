@@ -1,3 +1,6 @@
+Imports System.Windows.Forms
+Imports Microsoft.VisualBasic.ApplicationServices
+
 Public Class FrmMainTests
 
     <Fact>
@@ -18,6 +21,29 @@ Public Class FrmMainTests
             Assert.Equal("Standard", form.CoinTracerDataSet.Szenarien.Single().Bezeichnung)
             form.cbxTables.SelectedItem = "Szenarien"
             Assert.Equal("Standard", form.grdTable.Rows(0).Cells("Bezeichnung").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ASecondStartWarnsAndLeavesTheOpenWindowOpen()
+        NewDataDirectory()
+        Dim app As Object = Activator.CreateInstance(GetType(frmMain).Assembly.GetType("CoinTracer.My.MyApplication"), True)
+        Dim raise As Reflection.MethodInfo = app.GetType().GetMethod("OnStartupNextInstance", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Using form As New frmMain(), confirm As New Timer() With {.Interval = 200}
+            form.Show()
+            Dim warning As String = Nothing
+            ' Confirms the warning once it shows.
+            AddHandler confirm.Tick, Sub()
+                                         For Each shown As Form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f IsNot form).ToList()
+                                             warning = shown.Text
+                                             shown.Close()
+                                         Next
+                                     End Sub
+            confirm.Start()
+            raise.Invoke(app, {New StartupNextInstanceEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({}), True)})
+            Assert.Equal("Mehrfachinstanz", warning)
+            Assert.False(form.IsDisposed)
+            Assert.True(form.Visible)
         End Using
     End Sub
 

@@ -133,7 +133,7 @@ Public Class TableAdapterTests
         Assert.Equal(New Date(2024, 7, 1), ta.GetData().FindByID(first.ID).Zeitpunkt)
         Assert.Equal(1, ta.Update(1, New Date(2024, 7, 2), "LIFO", first.ID, 1, New Date(2024, 7, 1), "FIFO"))
 
-        ' FillBySQL keeps its condition in the adapter's select command.
+        ' Rows read through FillBySQL write back through Update.
         Dim filtered As New KalkulationenTableAdapter()
         Dim table As New CoinTracerDataSet.KalkulationenDataTable()
         Assert.Equal(3, filtered.FillBySQL(table, "WHERE SzenarioID = 1"))
@@ -291,18 +291,48 @@ Public Class TableAdapterTests
         Assert.Equal(1, types.FillBySQL(typeTable, "SELECT * FROM TradeTypen WHERE Code = 'buy'"))
         Assert.Equal(2, types.FillBySQL(typeTable, "WHERE SortID > 1"))
         Assert.Equal({"Transfer", "Verkauf"}, typeTable.Select(Function(r) r.Bezeichnung))
-        ' Without ClearBeforeFill the command keeps the earlier condition.
+        ' Each call starts from the adapter's own query, also without ClearBeforeFill, and a plain
+        ' fill afterwards reads all rows again.
         types.ClearBeforeFill = False
-        typeTable.Clear()
-        Assert.Equal(1, types.FillBySQL(typeTable, "AND Code = 'sell'"))
+        Assert.Equal(1, types.FillBySQL(typeTable, "WHERE Code = 'buy'"))
+        Assert.Equal(3, typeTable.Count)
+        Assert.Equal(3, types.GetData().Count)
 
-        Assert.Equal(1, New KonfigurationTableAdapter().FillBySQL(New CoinTracerDataSet.KonfigurationDataTable(), "WHERE Wert = 'y'"))
-        Assert.Equal(1, New _VersionsTableAdapter().FillBySQL(New CoinTracerDataSet._VersionsDataTable(), "WHERE Major = 2"))
-        Assert.Equal(1, New ApiDatenTableAdapter().FillBySQL(New CoinTracerDataSet.ApiDatenDataTable(), "WHERE PlattformID = 206"))
-        Assert.Equal(0, New VW_TransfersTableAdapter().FillBySQL(New CoinTracerDataSet.VW_TransfersDataTable(), "WHERE ZielPlattformID = 202"))
-        Assert.Equal(1, New VW_BerechnungenTableAdapter().FillBySQL(New CoinTracerDataSet.VW_BerechnungenDataTable(), "WHERE Szenario = 'Standard'"))
-        Assert.Equal(0, New VW_GainingsReportDailyTableAdapter().FillBySQL(New CoinTracerDataSet.VW_GainingsReportDailyDataTable(), "WHERE SzenarioID = 2"))
-        Assert.Equal(1, New VW_GainingsReportDailyTableAdapter().FillBySQL(New CoinTracerDataSet.VW_GainingsReportDailyDataTable(), "WHERE SzenarioID = 1"))
+        Dim konfiguration As New KonfigurationTableAdapter() With {.ClearBeforeFill = False}
+        Dim konfigurationTable As New CoinTracerDataSet.KonfigurationDataTable()
+        Assert.Equal(1, konfiguration.FillBySQL(konfigurationTable, "WHERE Wert = 'y'"))
+        Assert.Equal(1, konfiguration.FillBySQL(konfigurationTable, "WHERE Wert = 'x'"))
+        Assert.Equal(2, konfiguration.GetData().Count)
+        Dim versions As New _VersionsTableAdapter() With {.ClearBeforeFill = False}
+        Dim versionTable As New CoinTracerDataSet._VersionsDataTable()
+        Assert.Equal(1, versions.FillBySQL(versionTable, "WHERE Major = 2"))
+        Assert.Equal(1, versions.FillBySQL(versionTable, "WHERE Major = 1"))
+        Assert.Equal(2, versions.GetData().Count)
+        Dim api As New ApiDatenTableAdapter() With {.ClearBeforeFill = False}
+        Dim apiTable As New CoinTracerDataSet.ApiDatenDataTable()
+        Assert.Equal(1, api.FillBySQL(apiTable, "WHERE PlattformID = 206"))
+        Assert.Equal(1, api.FillBySQL(apiTable, "WHERE PlattformID = 202"))
+        Assert.Equal(2, api.GetData().Count)
+        Dim calculations As New KalkulationenTableAdapter() With {.ClearBeforeFill = False}
+        Dim calculationTable As New CoinTracerDataSet.KalkulationenDataTable()
+        Assert.Equal(0, calculations.FillBySQL(calculationTable, "WHERE SzenarioID = 2"))
+        Assert.Equal(1, calculations.FillBySQL(calculationTable, "WHERE SzenarioID = 1"))
+        Assert.Equal(1, calculations.GetData().Count)
+        Dim transfers As New VW_TransfersTableAdapter() With {.ClearBeforeFill = False}
+        Dim transferTable As New CoinTracerDataSet.VW_TransfersDataTable()
+        Assert.Equal(0, transfers.FillBySQL(transferTable, "WHERE ZielPlattformID = 202"))
+        Assert.Equal(1, transfers.FillBySQL(transferTable, "WHERE ZielPlattformID = 1"))
+        Assert.Equal(1, transfers.GetData().Count)
+        Dim results As New VW_BerechnungenTableAdapter() With {.ClearBeforeFill = False}
+        Dim resultTable As New CoinTracerDataSet.VW_BerechnungenDataTable()
+        Assert.Equal(0, results.FillBySQL(resultTable, "WHERE Szenario = 'Andere'"))
+        Assert.Equal(1, results.FillBySQL(resultTable, "WHERE Szenario = 'Standard'"))
+        Assert.Equal(1, results.GetData().Count)
+        Dim daily As New VW_GainingsReportDailyTableAdapter() With {.ClearBeforeFill = False}
+        Dim dailyTable As New CoinTracerDataSet.VW_GainingsReportDailyDataTable()
+        Assert.Equal(0, daily.FillBySQL(dailyTable, "WHERE SzenarioID = 2"))
+        Assert.Equal(1, daily.FillBySQL(dailyTable, "WHERE SzenarioID = 1"))
+        Assert.Equal(1, daily.GetData().Count)
     End Sub
 
     <Fact>
@@ -324,6 +354,8 @@ Public Class TableAdapterTests
         Assert.Equal(1, ta.Fill(march, Jan, Mar, 1, "206"))
         Assert.Equal(300D, Math.Round(march(0).Gesamtgewinn_EUR, 6))
         Assert.Equal(0D, march(0).Gewinn_EUR_Plattformen)
+        ' Platform 202 is not in a list that only holds 2020.
+        Assert.Equal(0D, ta.GetData(Jan, New Date(2024, 12, 31), 1, "2020").Single().Gewinn_EUR_Plattformen)
         Assert.Equal(10D, Math.Round(ta.GetData(Jan, New Date(2024, 12, 31), 2, "206").Single().Gewinn_EUR_steuerpflichtig, 6))
     End Sub
 

@@ -1019,7 +1019,11 @@ Namespace CoinTracerDataSetTableAdapters
                 End If
             End If
             Me._commandCollection(0).CommandText = newSQL
-            Return Me.Fill(dataTable)
+            Try
+                Return Me.Fill(dataTable)
+            Finally
+                Me._commandCollection(0).CommandText = oldSQL
+            End Try
         End Function
     End Class
     

@@ -198,7 +198,12 @@ Namespace CoinTracerDataSetTableAdapters
                 End If
             End If
             
-            Dim ret As Integer = Me.Fill(dataTable)
+            Dim ret As Integer
+            Try
+                ret = Me.Fill(dataTable)
+            Finally
+                Me._commandCollection(0).CommandText = Originalsql
+            End Try
             
             Return ret
         End Function
@@ -395,7 +400,12 @@ Namespace CoinTracerDataSetTableAdapters
                 End If
             End If
             
-            Dim ret As Integer = Me.Fill(dataTable)
+            Dim ret As Integer
+            Try
+                ret = Me.Fill(dataTable)
+            Finally
+                Me._commandCollection(0).CommandText = Originalsql
+            End Try
             
             Return ret
         End Function

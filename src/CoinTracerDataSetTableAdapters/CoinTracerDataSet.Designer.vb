@@ -199,7 +199,11 @@ Namespace CoinTracerDataSetTableAdapters
             Else
                 Me._commandCollection(0).CommandText += " " & WhereEtcExpression
             End If
-            Return Fill(dataTable)
+            Try
+                Return Fill(dataTable)
+            Finally
+                Me._commandCollection(0).CommandText = commandText
+            End Try
         End Function
     End Class
 

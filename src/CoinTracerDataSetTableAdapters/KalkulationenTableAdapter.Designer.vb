@@ -580,7 +580,11 @@ Namespace CoinTracerDataSetTableAdapters
             Else
                 Me._commandCollection(0).CommandText &= " " & WhereEtcExpression
             End If
-            Return Me.Fill(dataTable)
+            Try
+                Return Me.Fill(dataTable)
+            Finally
+                Me._commandCollection(0).CommandText = SQL
+            End Try
         End Function
     End Class
     

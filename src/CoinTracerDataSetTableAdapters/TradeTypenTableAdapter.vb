@@ -6,8 +6,8 @@ Namespace CoinTracerDataSetTableAdapters
 
         Public Overloads Function FillBySQL(dataTable As CoinTracerDataSet.TradeTypenDataTable,
                                              Optional WhereEtcExpression As String = "") As Integer
-            ' Rebuilding resets the text to the default query; otherwise an earlier expression
-            ' stays in it.
+            ' Rebuilding resets the text to the default query; after the fill the text is set back
+            ' to the one it had before, so no expression stays in it.
             If _commandCollection Is Nothing Or ClearBeforeFill Then InitCommandCollection()
             Dim sql As String = _commandCollection(0).CommandText
             If WhereEtcExpression.ToUpper.StartsWith("SELECT") Then                 'damit kann ein ganzer neuer SQL-Command übergeben werden; äußerst praktisch!
@@ -19,7 +19,11 @@ Namespace CoinTracerDataSetTableAdapters
             Else
                 _commandCollection(0).CommandText += " " & WhereEtcExpression
             End If
-            Return Fill(dataTable)
+            Try
+                Return Fill(dataTable)
+            Finally
+                _commandCollection(0).CommandText = sql
+            End Try
         End Function
     End Class
 End Namespace

@@ -150,8 +150,8 @@ Namespace CoinTracerDataSetTableAdapters
             Me._commandCollection(0) = New Global.System.Data.SQLite.SQLiteCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"sum([Gesamtgewinn EUR]) AS [Gesamtgewinn EUR],"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"sum(["& _ 
-                "Gewinn EUR steuerpflichtig]) AS [Gewinn EUR steuerpflichtig],"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"sum(case when instr(@PlattformIDs, _QuellPlattformID) > "& _ 
-                "0 then [Gesamtgewinn EUR] else 0 end) AS [Gewinn EUR Plattformen]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM           "& _ 
+                "Gewinn EUR steuerpflichtig]) AS [Gewinn EUR steuerpflichtig],"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"sum(case when ' ' || @PlattformIDs || ' ' GLOB '*[^0-9]' || "& _ 
+                "_QuellPlattformID || '[^0-9]*' then [Gesamtgewinn EUR] else 0 end) AS [Gewinn EUR Plattformen]"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM           "& _ 
                 " VW_Gainings"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE Zeitpunkt BETWEEN @TimeFrom AND @TimeTo AND _SzenarioID = @SzenarioID"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.System.Data.SQLite.SQLiteParameter = New Global.System.Data.SQLite.SQLiteParameter()

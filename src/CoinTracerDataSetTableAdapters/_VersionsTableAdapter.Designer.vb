@@ -536,7 +536,11 @@ Namespace CoinTracerDataSetTableAdapters
             Else
                 _commandCollection(0).CommandText += " " & WhereEtcExpression
             End If
-            Return Fill(dataTable)
+            Try
+                Return Fill(dataTable)
+            Finally
+                _commandCollection(0).CommandText = wc
+            End Try
         End Function
     End Class
     
