@@ -27,8 +27,8 @@ Public Class FrmMainTests
     <Fact>
     Public Sub ASecondStartWarnsAndLeavesTheOpenWindowOpen()
         NewDataDirectory()
-        Dim app As Object = Activator.CreateInstance(GetType(frmMain).Assembly.GetType("CoinTracer.My.MyApplication"), True)
-        Dim raise As Reflection.MethodInfo = app.GetType().GetMethod("OnStartupNextInstance", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        Dim app As New Global.CoinTracer.My.MyApplication()
+        Dim raise As Reflection.MethodInfo = GetType(Global.CoinTracer.My.MyApplication).GetMethod("OnStartupNextInstance", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
         Using form As New frmMain(), confirm As New Timer() With {.Interval = 200}
             form.Show()
             Dim warning As String = Nothing
