@@ -142,99 +142,99 @@ Namespace CoinTracerDataSetTableAdapters
                 "] = @Original_Datum)) AND ((@IsNull_Bemerkung = 1 AND [Bemerkung] IS NULL) OR (["& _ 
                 "Bemerkung] = @Original_Bemerkung)))"
             Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
-            Dim param2 As Global.System.Data.SQLite.SQLiteParameter
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_ID"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "ID"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Major"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Major"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Minor"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Minor"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Revision"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Revision"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@IsNull_Datum"
-            param2.DbType = Global.System.Data.DbType.Int32
-            param2.DbType = Global.System.Data.DbType.Int32
-            param2.SourceColumn = "Datum"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param2.SourceColumnNullMapping = true
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Datum"
-            param2.DbType = Global.System.Data.DbType.DateTime
-            param2.DbType = Global.System.Data.DbType.DateTime
-            param2.SourceColumn = "Datum"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@IsNull_Bemerkung"
-            param2.DbType = Global.System.Data.DbType.Int32
-            param2.DbType = Global.System.Data.DbType.Int32
-            param2.SourceColumn = "Bemerkung"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param2.SourceColumnNullMapping = true
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Bemerkung"
-            param2.DbType = Global.System.Data.DbType.String
-            param2.SourceColumn = "Bemerkung"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.DeleteCommand.Parameters.Add(param2)
+            Dim param As Global.System.Data.SQLite.SQLiteParameter
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_ID"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "ID"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Major"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Major"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Minor"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Minor"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Revision"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Revision"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@IsNull_Datum"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SourceColumn = "Datum"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Datum"
+            param.DbType = Global.System.Data.DbType.DateTime
+            param.DbType = Global.System.Data.DbType.DateTime
+            param.SourceColumn = "Datum"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@IsNull_Bemerkung"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SourceColumn = "Bemerkung"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.DeleteCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Bemerkung"
+            param.DbType = Global.System.Data.DbType.String
+            param.SourceColumn = "Bemerkung"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.DeleteCommand.Parameters.Add(param)
             Me._adapter.InsertCommand = New Global.System.Data.SQLite.SQLiteCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [main].[sqlite_default_schema].[_Versions] ([Major], [Minor], [Revisi"& _ 
                 "on], [Datum], [Bemerkung]) VALUES (@Major, @Minor, @Revision, @Datum, @Bemerkung"& _ 
                 ")"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Major"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Major"
-            Me._adapter.InsertCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Minor"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Minor"
-            Me._adapter.InsertCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Revision"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Revision"
-            Me._adapter.InsertCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Datum"
-            param2.DbType = Global.System.Data.DbType.DateTime
-            param2.DbType = Global.System.Data.DbType.DateTime
-            param2.SourceColumn = "Datum"
-            Me._adapter.InsertCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Bemerkung"
-            param2.DbType = Global.System.Data.DbType.String
-            param2.SourceColumn = "Bemerkung"
-            Me._adapter.InsertCommand.Parameters.Add(param2)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Major"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Major"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Minor"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Minor"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Revision"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Revision"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Datum"
+            param.DbType = Global.System.Data.DbType.DateTime
+            param.DbType = Global.System.Data.DbType.DateTime
+            param.SourceColumn = "Datum"
+            Me._adapter.InsertCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Bemerkung"
+            param.DbType = Global.System.Data.DbType.String
+            param.SourceColumn = "Bemerkung"
+            Me._adapter.InsertCommand.Parameters.Add(param)
             Me._adapter.UpdateCommand = New Global.System.Data.SQLite.SQLiteCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [main].[sqlite_default_schema].[_Versions] SET [Major] = @Major, [Minor] = "& _ 
@@ -244,92 +244,92 @@ Namespace CoinTracerDataSetTableAdapters
                 "] IS NULL) OR ([Datum] = @Original_Datum)) AND ((@IsNull_Bemerkung = 1 AND [Beme"& _ 
                 "rkung] IS NULL) OR ([Bemerkung] = @Original_Bemerkung)))"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Major"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Major"
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Minor"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Minor"
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Revision"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Revision"
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Datum"
-            param2.DbType = Global.System.Data.DbType.DateTime
-            param2.DbType = Global.System.Data.DbType.DateTime
-            param2.SourceColumn = "Datum"
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Bemerkung"
-            param2.DbType = Global.System.Data.DbType.String
-            param2.SourceColumn = "Bemerkung"
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_ID"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "ID"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Major"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Major"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Minor"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Minor"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Revision"
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.DbType = Global.System.Data.DbType.Int64
-            param2.SourceColumn = "Revision"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@IsNull_Datum"
-            param2.DbType = Global.System.Data.DbType.Int32
-            param2.DbType = Global.System.Data.DbType.Int32
-            param2.SourceColumn = "Datum"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param2.SourceColumnNullMapping = true
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Datum"
-            param2.DbType = Global.System.Data.DbType.DateTime
-            param2.DbType = Global.System.Data.DbType.DateTime
-            param2.SourceColumn = "Datum"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@IsNull_Bemerkung"
-            param2.DbType = Global.System.Data.DbType.Int32
-            param2.DbType = Global.System.Data.DbType.Int32
-            param2.SourceColumn = "Bemerkung"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            param2.SourceColumnNullMapping = true
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
-            param2 = New Global.System.Data.SQLite.SQLiteParameter()
-            param2.ParameterName = "@Original_Bemerkung"
-            param2.DbType = Global.System.Data.DbType.String
-            param2.SourceColumn = "Bemerkung"
-            param2.SourceVersion = Global.System.Data.DataRowVersion.Original
-            Me._adapter.UpdateCommand.Parameters.Add(param2)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Major"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Major"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Minor"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Minor"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Revision"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Revision"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Datum"
+            param.DbType = Global.System.Data.DbType.DateTime
+            param.DbType = Global.System.Data.DbType.DateTime
+            param.SourceColumn = "Datum"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Bemerkung"
+            param.DbType = Global.System.Data.DbType.String
+            param.SourceColumn = "Bemerkung"
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_ID"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "ID"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Major"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Major"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Minor"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Minor"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Revision"
+            param.DbType = Global.System.Data.DbType.Int64
+            param.DbType = Global.System.Data.DbType.Int64
+            param.SourceColumn = "Revision"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@IsNull_Datum"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SourceColumn = "Datum"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Datum"
+            param.DbType = Global.System.Data.DbType.DateTime
+            param.DbType = Global.System.Data.DbType.DateTime
+            param.SourceColumn = "Datum"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@IsNull_Bemerkung"
+            param.DbType = Global.System.Data.DbType.Int32
+            param.DbType = Global.System.Data.DbType.Int32
+            param.SourceColumn = "Bemerkung"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            param.SourceColumnNullMapping = true
+            Me._adapter.UpdateCommand.Parameters.Add(param)
+            param = New Global.System.Data.SQLite.SQLiteParameter()
+            param.ParameterName = "@Original_Bemerkung"
+            param.DbType = Global.System.Data.DbType.String
+            param.SourceColumn = "Bemerkung"
+            param.SourceVersion = Global.System.Data.DataRowVersion.Original
+            Me._adapter.UpdateCommand.Parameters.Add(param)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
@@ -528,18 +528,18 @@ Namespace CoinTracerDataSetTableAdapters
                         Or Me.ClearBeforeFill) Then
                 Me.InitCommandCollection
             End If
-            Dim wc As String = _commandCollection(0).CommandText
+            Dim commandText As String = _commandCollection(0).CommandText
             If WhereEtcExpression.ToUpper.StartsWith("SELECT") Then
                 _commandCollection(0).CommandText = WhereEtcExpression
-            ElseIf wc.ToUpper.Contains("ORDER BY") Then
-                _commandCollection(0).CommandText = wc.Replace("ORDER BY", WhereEtcExpression & " ORDER BY")
+            ElseIf commandText.ToUpper.Contains("ORDER BY") Then
+                _commandCollection(0).CommandText = commandText.Replace("ORDER BY", WhereEtcExpression & " ORDER BY")
             Else
                 _commandCollection(0).CommandText += " " & WhereEtcExpression
             End If
             Try
                 Return Fill(dataTable)
             Finally
-                _commandCollection(0).CommandText = wc
+                _commandCollection(0).CommandText = commandText
             End Try
         End Function
     End Class
