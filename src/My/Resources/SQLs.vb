@@ -62,8 +62,8 @@ Namespace My.Resources
                 Return resourceCulture
             End Get
             Set(ByVal value As Global.System.Globalization.CultureInfo)
-                ' Every getter below passes this value on the next read. Nothing hands the choice
-                ' back to the thread's CurrentUICulture.
+                ' Every getter below passes this value on the next read. Setting Nothing hands the
+                ' choice back to the thread's CurrentUICulture.
                 resourceCulture = value
             End Set
         End Property
@@ -136,9 +136,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        ''' <summary>
-        ''' The v39 steps jump from 10 to 17, and no property exists for steps 11 to 16.
-        ''' </summary>
         Friend Shared ReadOnly Property db_v39_17() As String
             Get
                 Return ResourceManager.GetString("db_v39_17", resourceCulture)
@@ -163,9 +160,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        ''' <summary>
-        ''' A second gap follows: no property exists for v39 steps 21 to 24.
-        ''' </summary>
         Friend Shared ReadOnly Property db_v39_25() As String
             Get
                 Return ResourceManager.GetString("db_v39_25", resourceCulture)
@@ -184,9 +178,6 @@ Namespace My.Resources
             End Get
         End Property
 
-        ''' <summary>
-        ''' Version 40 has a getter for every step from 01 to 26, with no gaps.
-        ''' </summary>
         Friend Shared ReadOnly Property db_v40_01() As String
             Get
                 Return ResourceManager.GetString("db_v40_01", resourceCulture)
@@ -349,18 +340,12 @@ Namespace My.Resources
             End Get
         End Property
 
-        ''' <summary>
-        ''' Version 41 has steps 01 and 03 only, and no property exists for step 02.
-        ''' </summary>
         Friend Shared ReadOnly Property db_v41_03() As String
             Get
                 Return ResourceManager.GetString("db_v41_03", resourceCulture)
             End Get
         End Property
 
-        ''' <summary>
-        ''' Versions 42 to 46 each run from step 01 without gaps: 10, 6, 3, 1 and 2 steps.
-        ''' </summary>
         Friend Shared ReadOnly Property db_v42_01() As String
             Get
                 Return ResourceManager.GetString("db_v42_01", resourceCulture)
