@@ -252,7 +252,7 @@ Public Class TableAdapterTests
         ta.Fill(table)
         table.FindByID(202).ApiBaseUrl = "http://localhost/"
         table.FindByID(207).Delete()
-        table.AddApiPlattformenRow(206 + 100, "Neu", "NEU", Nothing, 1, False, True, False, Nothing, False, Jan, False, False)
+        table.AddApiPlattformenRow(306, "Neu", "NEU", Nothing, 1, False, True, False, Nothing, False, Jan, False, False)
         Assert.Equal(3, ta.Update(table))
         ta.Fill(table)
         Assert.Equal({202L, 206L}, table.Select(Function(r) r.ID).OrderBy(Function(id) id))
